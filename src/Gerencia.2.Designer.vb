@@ -1,0 +1,54 @@
+Partial Class Gerencia
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents img_menu As PictureBox
+    Friend WithEvents img_logo As PictureBox
+    Friend WithEvents lbl_usuario As Label
+    Friend WithEvents lbl_sair As Label
+    Friend WithEvents img_btn_fechar As PictureBox
+    Friend WithEvents img_btn_minimizar As PictureBox
+    Friend WithEvents lbl_logout As Label
+    Friend WithEvents img_btn_usuario As PictureBox
+    Friend WithEvents img_btn_cad_usuarios As PictureBox
+    Friend WithEvents img_btn_clients As PictureBox
+    Friend WithEvents img_btn_logout As PictureBox
+    Friend WithEvents img_btn_sair As PictureBox
+    Friend WithEvents group2 As Panel
+    Friend WithEvents group1 As Panel
+    Friend WithEvents Timer1 As Timer
+    Friend WithEvents img_logo2 As PictureBox
+    Friend WithEvents lbl_reports As Label
+    Friend WithEvents lbl_products As Label
+    Friend WithEvents lbl_clients As Label
+    Friend WithEvents lbl_cad_usuarios As Label
+    Friend WithEvents GROUPGERAL As Panel
+    Friend WithEvents img_btn_products As PictureBox
+    Friend WithEvents img_btn_reports As PictureBox
+    Friend WithEvents group_usuario As Panel
+    Friend WithEvents txt_confirma_senha As TextBox
+    Friend WithEvents txt_senha As TextBox
+    Friend WithEvents Label6 As Label
+    Friend WithEvents Label5 As Label
+    Friend WithEvents Label4 As Label
+    Friend WithEvents txt_login As TextBox
+    Friend WithEvents btn_editar As Button
+    Friend WithEvents Label8 As Label
+    Friend WithEvents lbl_usuario_completo As Label
+    Friend WithEvents group_funcionario As Panel
+    Friend WithEvents btn_voltar_funcionarios As Button
+    Friend WithEvents btn_excluir_funcionario As Button
+    Friend WithEvents btn_detalhes_funcionario As Button
+    Friend WithEvents btn_cadastrar_funcionario As Button
+    Friend WithEvents group_funcionario_cad As Panel
+    Friend WithEvents Label1 As Label
+    Friend WithEvents group_funcionario_exc As Panel
+    Friend WithEvents Label3 As Label
+    Friend WithEvents group_funcionario_det As Panel
+    Friend WithEvents Label2 As Label
+    Friend WithEvents cmb_cargo_funcionario_cad As ComboBox
+    Friend WithEvents txt_senha_funcionario_cad As TextBox
+    Friend WithEvents txt_login_funcionario_cad As TextBox
+    Friend WithEvents Label11 As Label
+    Friend WithEvents Label10 As Label
+    Friend WithEvents Label9 As Label
+End Class
