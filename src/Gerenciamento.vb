@@ -91,7 +91,7 @@ Partial Public Class Gerencia
         End If
     End Sub
 
-    Private Sub Gerencia_Load(sender As Object, e As EventArgs)
+    Private Sub Gerencia_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ConectaBancoMySql()
         lbl_usuario.Text = usuariologado
 
