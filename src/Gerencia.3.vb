@@ -32,8 +32,9 @@ Partial Public Class Gerencia
         End If
     End Sub
 
-    Private Sub txt_cpf_clientes_cad_DoubleClick(sender As Object, e As EventArgs) Handles txt_cpf_clientes_cad.DoubleClick
+    Private Sub txt_cpf_clientes_cad_DoubleClick(sender As Object, e As EventArgs) Handles txt_cpf_clientes_cad.DoubleClick, btn_cancelar_clientes_cad.Click
         limpar_campos_clientes_cad()
+        txt_cpf_clientes_cad.Focus()
     End Sub
 
     Private Sub btn_confirmar_clientes_cad_Click(sender As Object, e As EventArgs) Handles btn_confirmar_clientes_cad.Click

@@ -254,7 +254,7 @@ Partial Public Class Gerencia
         Enter_KeyDown(sender, e)
     End Sub
 
-    Private Sub txt_cpf_funcionario_cad_DoubleClick(sender As Object, e As EventArgs) Handles txt_cpf_funcionario_cad.DoubleClick
+    Private Sub txt_cpf_funcionario_cad_DoubleClick(sender As Object, e As EventArgs) Handles txt_cpf_funcionario_cad.DoubleClick, btn_cancelar_funcionario_cad.Click
         limpar_campos_funcionario()
         txt_cpf_funcionario_cad.Focus()
     End Sub
@@ -430,6 +430,8 @@ Partial Public Class Gerencia
                 sql = "select * from tb_usuarios where senha=? and id_usuario='" & idlogado & "'"
                 rs = executar_com_parametros(sql, senha_confirmadora)
                 If rs.EOF = False Then
+                    sql = "delete from tb_usuarios where " & cmb_procurar_funcionario_exc.Text & " = ?"
+                    rs = executar_com_parametros(sql, txtm_procurar_funcionario_exc.Text)
                     MsgBox("Exclusão realizada.", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "EXCLUINDO")
                     cmb_procurar_funcionario_exc.SelectedIndex = -1
                     txtm_procurar_funcionario_exc.Enabled = False
