@@ -124,6 +124,24 @@ Public Module Apoio
         Return textos
     End Function
 
+    ' Deixa a janela trabalhar (timers, pintura) até a condição valer ou passarem 10 s.
+    Public Sub Esperar(condicao As Func(Of Boolean))
+        Dim limite = Date.Now.AddSeconds(10)
+        While Not condicao() AndAlso Date.Now < limite
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        End While
+    End Sub
+
+    ' Cada linha da grade como "célula|célula|...".
+    Public Function Linhas(grade As DataGridView) As String()
+        Return grade.Rows.Cast(Of DataGridViewRow).Where(Function(l) Not l.IsNewRow).Select(Function(l) String.Join("|", l.Cells.Cast(Of DataGridViewCell).Select(Function(c) c.FormattedValue))).ToArray()
+    End Function
+
+    Public Sub DuploClique(grade As DataGridView, linha As Integer)
+        Chamar(grade, "OnCellDoubleClick", New DataGridViewCellEventArgs(0, linha))
+    End Sub
+
     ' Abre o Login como o programa e entra com a conta; devolve as mensagens que aparecerem.
     Public Function Entrar(login As String, senha As String) As List(Of String)
         Janelas.Login.Show()

@@ -16,7 +16,7 @@ Public Module Processo
 
     ' Código de saída do programa depois do cenário, ou -1 se ele seguia aberto após 30 s.
     Public Function Rodar(classe As Type, cenario As String) As Integer
-        Dim inicio As New ProcessStartInfo("mono", $"""{classe.Assembly.Location}"" {classe.FullName} {cenario}") With {.UseShellExecute = False}
+        Dim inicio As New ProcessStartInfo("mono", $"""{New Uri(classe.Assembly.CodeBase).LocalPath}"" {classe.FullName} {cenario}") With {.UseShellExecute = False}
         Using programa = Process.Start(inicio)
             If programa.WaitForExit(30000) Then Return programa.ExitCode
             programa.Kill()
