@@ -112,7 +112,7 @@ Public Module Apoio
                         janela.Controls.OfType(Of TextBox).First().Text = resposta
                         resposta = MsgBoxResult.Ok
                     End If
-                    janela.DialogResult = CType(resposta, DialogResult)
+                    janela.BeginInvoke(Sub() janela.DialogResult = CType(resposta, DialogResult))
                 Next
             End Sub
         relogio.Start()
