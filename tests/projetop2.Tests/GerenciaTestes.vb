@@ -67,15 +67,19 @@ Public Class GerenciaTestes
         Assert.Equal({"Login"}, Visiveis())
     End Sub
 
-    <Fact>
-    Public Sub J11_cadastrar_funcionario_com_o_cargo_escolhido()
-        Dim g = Abrir()
+    Private Shared Sub Preencher_funcionario(g As Gerencia, cpf As String)
         Clicar(g.lbl_cad_usuarios)
         Clicar(g.btn_cadastrar_funcionario)
-        g.txt_cpf_funcionario_cad.Text = "12345678900"
+        g.txt_cpf_funcionario_cad.Text = cpf
         g.txt_nome_funcionario_cad.Text = "Paula Dias"
         g.txt_login_funcionario_cad.Text = "paula"
         g.txt_senha_funcionario_cad.Text = "p1"
+    End Sub
+
+    <Fact>
+    Public Sub J11_cadastrar_funcionario_com_o_cargo_escolhido()
+        Dim g = Abrir()
+        Preencher_funcionario(g, "12345678900")
         g.cmb_cargo_funcionario_cad.Focus()
         Assert.Equal({"Gerente", "Vendedor"}, g.cmb_cargo_funcionario_cad.Items.Cast(Of String))
         g.cmb_cargo_funcionario_cad.SelectedIndex = 1
@@ -89,14 +93,9 @@ Public Class GerenciaTestes
     Public Sub J11_cadastro_de_funcionario_recusa_CPF_usado_e_campo_vazio()
         NovoUsuario("Ana Reis", "ana", "a1", 2, cpf:="111.111.111-11")
         Dim g = Abrir()
-        Clicar(g.lbl_cad_usuarios)
-        Clicar(g.btn_cadastrar_funcionario)
-        g.txt_cpf_funcionario_cad.Text = "11111111111"
+        Preencher_funcionario(g, "11111111111")
         Assert.Equal({"CPF de usuário já cadastrado."}, Dialogos(Sub() Tecla(g.txt_cpf_funcionario_cad, Keys.Enter)))
         Assert.Equal("   .   .   -", g.txt_cpf_funcionario_cad.Text)
-        g.txt_nome_funcionario_cad.Text = "Outra Ana"
-        g.txt_login_funcionario_cad.Text = "ana2"
-        g.txt_senha_funcionario_cad.Text = "a2"
         Assert.Equal({"Preencha todos os campos."}, Dialogos(Sub() Clicar(g.btn_confirmar_funcionario_cad)))
         g.cmb_cargo_funcionario_cad.Focus()
         g.cmb_cargo_funcionario_cad.SelectedIndex = 1
@@ -108,12 +107,7 @@ Public Class GerenciaTestes
     <Fact>
     Public Sub J11_J14_Cancelar_limpa_os_cadastros_e_volta_ao_CPF()
         Dim g = Abrir()
-        Clicar(g.lbl_cad_usuarios)
-        Clicar(g.btn_cadastrar_funcionario)
-        g.txt_cpf_funcionario_cad.Text = "12345678900"
-        g.txt_nome_funcionario_cad.Text = "Paula Dias"
-        g.txt_login_funcionario_cad.Text = "paula"
-        g.txt_senha_funcionario_cad.Text = "p1"
+        Preencher_funcionario(g, "12345678900")
         g.txt_nome_funcionario_cad.Focus()
         Clicar(g.btn_cancelar_funcionario_cad)
         Assert.Equal("   .   .   -", g.txt_cpf_funcionario_cad.Text & g.txt_nome_funcionario_cad.Text & g.txt_login_funcionario_cad.Text & g.txt_senha_funcionario_cad.Text)
