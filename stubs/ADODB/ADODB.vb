@@ -26,7 +26,6 @@ Public Class Connection
     End Function
 
     Friend Function Executar(comando As String, parametros As List(Of Parameter)) As Recordset
-        If texto_conexao Is Nothing Then Throw New InvalidOperationException("Conexão fechada.")
         Using conexao As New MySqlConnection(texto_conexao)
             conexao.Open()
             Using cmd As New MySqlCommand(comando, conexao)
