@@ -3,19 +3,14 @@ Public Class ConsultaC
     Private Sub SairToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SairToolStripMenuItem.Click
         Dim pwd As String = InputBox("Execução Interrompida." & vbNewLine & "Por favor digite a senha para retornar.",
                    "Restrição de Acesso")
-        If pwd = "admin" Then
+        sql = "select * from tb_usuarios where senha=? and cargo = " & "1" & ""
+        rs = ConsultaParametrizada(sql, pwd)
+        If rs.EOF = False Then
             Me.Close()
             End
-        Else
-            sql = "select * from tb_usuarios where senha=? and cargo = " & "1" & ""
-            rs = ConsultaParametrizada(sql, pwd)
-            If rs.EOF = False Then
-                Me.Close()
-                End
 
-            Else
-                MsgBox("Senha Inválida", vbCritical, "ACESSO NEGADO")
-            End If
+        Else
+            MsgBox("Senha Inválida", vbCritical, "ACESSO NEGADO")
         End If
 
     End Sub
@@ -23,22 +18,14 @@ Public Class ConsultaC
     Private Sub RetornarAoLoginToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RetornarAoLoginToolStripMenuItem.Click
         Dim pwd As String = InputBox("Execução Interrompida." & vbNewLine & "Por favor digite a senha para retornar.",
                    "Restrição de Acesso")
-        If pwd = "admin" Then
+        sql = "select * from tb_usuarios where senha=? and cargo = " & "1" & ""
+        rs = ConsultaParametrizada(sql, pwd)
+        If rs.EOF = False Then
             Login.Show()
             Me.Hide()
+
         Else
-
-            sql = "select * from tb_usuarios where senha=? and cargo = " & "1" & ""
-            rs = ConsultaParametrizada(sql, pwd)
-            If rs.EOF = False Then
-                Login.Show()
-                Me.Hide()
-
-            Else
-                MsgBox("Senha Inválida", vbCritical, "ACESSO NEGADO")
-            End If
-
-
+            MsgBox("Senha Inválida", vbCritical, "ACESSO NEGADO")
         End If
 
     End Sub

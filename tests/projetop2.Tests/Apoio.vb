@@ -13,6 +13,7 @@ Public MustInherit Class TesteDoPrograma
             db.Execute("truncate table " & tabela)
         Next
         db.Execute("delete from tb_usuarios where id_usuario > 1")
+        db.Execute("update tb_usuarios set senha = 'admin' where id_usuario = 1")
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

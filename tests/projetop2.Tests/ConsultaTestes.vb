@@ -29,9 +29,11 @@ Public Class ConsultaTestes
     Public Sub J7_Retornar_ao_Login_so_com_senha_de_gerente()
         NovoUsuario("Vera", "vera", "senha-v", 2)
         NovoUsuario("Gerente Dois", "g2", "senha-g2", 1)
+        Consultar("update tb_usuarios set senha = 'chefe' where id_usuario = 1")
         Dim c = Abrir()
         Dim pedido = "Execução Interrompida." & vbCrLf & "Por favor digite a senha para retornar."
         Assert.Equal({pedido, "Senha Inválida"}, Dialogos(Sub() c.RetornarAoLoginToolStripMenuItem.PerformClick(), "senha-v"))
+        Assert.Equal({pedido, "Senha Inválida"}, Dialogos(Sub() c.RetornarAoLoginToolStripMenuItem.PerformClick(), "admin"))
         Assert.Equal({pedido, "Senha Inválida"}, Dialogos(Sub() c.SairToolStripMenuItem.PerformClick(), "errada"))
         Assert.Equal({"ConsultaC"}, Visiveis())
         Dialogos(Sub() c.RetornarAoLoginToolStripMenuItem.PerformClick(), "senha-g2")
