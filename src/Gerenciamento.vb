@@ -291,8 +291,8 @@ Partial Public Class Gerencia
                 txt_cpf_funcionario_cad.Text = ""
                 txt_cpf_funcionario_cad.Focus()
             Else
-                sql = "insert into tb_usuarios (nome, login, senha, cargo, status, cpf) values(?,?,?," & cmb_cargo_funcionario_cad.SelectedIndex + 1 & ",'ativo',?)"
-                rs = executar_com_parametros(sql, txt_nome_funcionario_cad.Text, txt_login_funcionario_cad.Text, txt_senha_funcionario_cad.Text, txt_cpf_funcionario_cad.Text)
+                sql = "insert into tb_usuarios (nome, login, senha, cargo, status, cpf) values(?,?,?,(select id_cargo from tb_cargos where cargo=?),'ativo',?)"
+                rs = executar_com_parametros(sql, txt_nome_funcionario_cad.Text, txt_login_funcionario_cad.Text, txt_senha_funcionario_cad.Text, cmb_cargo_funcionario_cad.Text, txt_cpf_funcionario_cad.Text)
 
                 MsgBox("Usuário cadastrado com sucesso.", MsgBoxStyle.Information, "INFORMAÇÃO")
                 limpar_campos_funcionario()
@@ -395,7 +395,7 @@ Partial Public Class Gerencia
     End Sub
     Private Sub txtm_procurar_funcionario_exc_LostFocus(sender As Object, e As EventArgs) Handles txtm_procurar_funcionario_exc.LostFocus
         If txtm_procurar_funcionario_exc.Text <> "" And txtm_procurar_funcionario_exc.Text <> "   .   .   -" Then
-            sql = "SELECT tb_usuarios.id_usuario, tb_usuarios.nome, tb_cargos.cargo, tb_usuarios.status FROM tb_usuarios INNER JOIN tb_cargos ON tb_usuarios.cargo = tb_cargos.id_cargo where " & cmb_procurar_funcionario_exc.Text & " = ?"
+            sql = "SELECT tb_usuarios.id_usuario, tb_usuarios.nome, tb_cargos.cargo, tb_usuarios.status FROM tb_usuarios INNER JOIN tb_cargos ON tb_usuarios.cargo = tb_cargos.id_cargo where " & cmb_procurar_funcionario_exc.Text & " = ? order by tb_usuarios.id_usuario"
             rs = executar_com_parametros(sql, txtm_procurar_funcionario_exc.Text)
             If rs.EOF = False Then
                 lbl_nome_funcionario_exc.Text = rs(1).Value
@@ -418,7 +418,7 @@ Partial Public Class Gerencia
     End Sub
 
     Private Sub btn_confirmar_funcionario_exc_Click(sender As Object, e As EventArgs) Handles btn_confirmar_funcionario_exc.Click
-        If txtm_procurar_funcionario_exc.Text = "" Then
+        If txtm_procurar_funcionario_exc.Text = "" Or txtm_procurar_funcionario_exc.Text = "   .   .   -" Then
             MsgBox("O campo de pesquisa está vazio", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "ATENÇÃO")
             txtm_procurar_funcionario_exc.Focus()
         Else
@@ -430,7 +430,7 @@ Partial Public Class Gerencia
                 sql = "select * from tb_usuarios where senha=? and id_usuario='" & idlogado & "'"
                 rs = executar_com_parametros(sql, senha_confirmadora)
                 If rs.EOF = False Then
-                    sql = "delete from tb_usuarios where " & cmb_procurar_funcionario_exc.Text & " = ?"
+                    sql = "delete from tb_usuarios where " & cmb_procurar_funcionario_exc.Text & " = ? order by id_usuario limit 1"
                     rs = executar_com_parametros(sql, txtm_procurar_funcionario_exc.Text)
                     MsgBox("Exclusão realizada.", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "EXCLUINDO")
                     cmb_procurar_funcionario_exc.SelectedIndex = -1

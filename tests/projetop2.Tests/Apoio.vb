@@ -14,6 +14,7 @@ Public MustInherit Class TesteDoPrograma
         Next
         db.Execute("delete from tb_usuarios where id_usuario > 1")
         db.Execute("update tb_usuarios set senha = 'admin' where id_usuario = 1")
+        db.Execute("delete from tb_cargos where id_cargo > 2")
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

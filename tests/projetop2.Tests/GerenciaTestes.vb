@@ -78,14 +78,15 @@ Public Class GerenciaTestes
 
     <Fact>
     Public Sub J11_cadastrar_funcionario_com_o_cargo_escolhido()
+        Consultar("insert into tb_cargos (id_cargo, cargo) values (4, 'Caixa')")
         Dim g = Abrir()
         Preencher_funcionario(g, "12345678900")
         g.cmb_cargo_funcionario_cad.Focus()
-        Assert.Equal({"Gerente", "Vendedor"}, g.cmb_cargo_funcionario_cad.Items.Cast(Of String))
-        g.cmb_cargo_funcionario_cad.SelectedIndex = 1
+        Assert.Equal({"Gerente", "Vendedor", "Caixa"}, g.cmb_cargo_funcionario_cad.Items.Cast(Of String))
+        g.cmb_cargo_funcionario_cad.SelectedIndex = 2
         Assert.Equal({"Usuário cadastrado com sucesso."}, Dialogos(Sub() Clicar(g.btn_confirmar_funcionario_cad)))
         Dim novo = Consultar("select nome, login, senha, cargo, status from tb_usuarios where cpf = ?", "123.456.789-00")
-        Assert.Equal({"Paula Dias", "paula", "p1", "2", "ativo"}, Enumerable.Range(0, 5).Select(Function(i) novo(i).Value.ToString))
+        Assert.Equal({"Paula Dias", "paula", "p1", "4", "ativo"}, Enumerable.Range(0, 5).Select(Function(i) novo(i).Value.ToString))
         Assert.Equal("", g.txt_nome_funcionario_cad.Text)
     End Sub
 
@@ -179,7 +180,10 @@ Public Class GerenciaTestes
     <Fact>
     Public Sub J13_excluir_funcionario_so_com_a_propria_senha()
         NovoUsuario("Carlos Souza", "carlos", "c1", 2)
+        NovoUsuario("Carlos Souza", "carlos2", "c2", 2)
         Dim g = Abrir()
+        Procurar_funcionario(g, 0, "")
+        Assert.Equal({"O campo de pesquisa está vazio"}, Dialogos(Sub() Clicar(g.btn_confirmar_funcionario_exc)))
         Procurar_funcionario(g, 1, "Carlos Souza")
         Assert.Equal({"Deseja realmente excluir este funcionário?" & vbCrLf & "Esta ação não terá volta.",
                       "Por motivos de segurança digite sua senha de acesso para concluir a ação:",
@@ -188,7 +192,7 @@ Public Class GerenciaTestes
         Assert.NotNull(Valor("select id_usuario from tb_usuarios where login = 'carlos'"))
         Assert.Equal("Exclusão realizada.", Dialogos(Sub() Clicar(g.btn_confirmar_funcionario_exc), MsgBoxResult.Yes, "admin").Last())
         Assert.Null(Valor("select id_usuario from tb_usuarios where login = 'carlos'"))
-        Assert.Equal(1L, Valor("select count(*) from tb_usuarios"))
+        Assert.Equal(2L, Valor("select count(*) from tb_usuarios"))
     End Sub
 
     <Fact>
