@@ -340,6 +340,7 @@ Public Class Vendedor
                     lbl_precoproduto.Text = FormatCurrency(rs(5).Value, 2)
                 Else
                     MsgBox("Código de produto não cadastrado.", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "ATENÇÃO")
+                    limpar_menu_vendas()
                     txt_idproduto.Focus()
                 End If
             Catch ex As Exception
@@ -466,7 +467,7 @@ Public Class Vendedor
 
     Private Sub btn_finalizar_compra_Click(sender As Object, e As EventArgs) Handles btn_finalizar_compra.Click
 
-        If txt_cpf_mask.Text = "" Or txt_nome_cliente.Text = "" Then
+        If txt_cpf_mask.Text = "" Or txt_cpf_mask.Text = "   .   .   -" Or txt_nome_cliente.Text = "" Then
             Exit Sub
         End If
 

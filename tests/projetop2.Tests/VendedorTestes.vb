@@ -84,6 +84,11 @@ Public Class VendedorTestes
         Assert.Equal("Jogo A", v.lbl_nomeproduto.Text)
         v.txt_quantidade.Text = "duas"
         Assert.Equal({"Quantidade sem valor numérico."}, Dialogos(Sub() Clicar(v.btn_adicionar)))
+        Codigo(v, jogo.ToString)
+        Assert.Equal({"Código de produto não cadastrado."}, Codigo(v, "999"))
+        Assert.Equal("Produto", v.lbl_nomeproduto.Text)
+        v.txt_quantidade.Text = "1"
+        Dialogos(Sub() Clicar(v.btn_adicionar))
         Assert.Equal(0, v.lista_produtos.Items.Count)
     End Sub
 
@@ -102,6 +107,8 @@ Public Class VendedorTestes
         Assert.Equal({"Jogo A", "Jogo B"}, v.lista_produtos.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(1).Text))
         Clicar(v.btn_pagamento)
         Assert.Equal("R$ 85,00", v.lbl_valor_total.Text)
+        v.txt_nome_cliente.Text = "Cliente Novo"
+        Assert.Empty(Dialogos(Sub() Clicar(v.btn_finalizar_compra)))
         v.txt_cpf_mask.Text = "98765432100"
         Tecla(v.txt_cpf_mask, Keys.Enter)
         v.txt_nome_cliente.Text = "Cliente Novo"
