@@ -58,12 +58,11 @@ Partial Public Class Gerencia
                 limpar_campos_clientes_cad()
                 txt_cpf_clientes_cad.Focus()
             Else
-                Dim stringdata = CStr(datanasc_clientes_cad.Value.Date)
+                Dim stringdata = datanasc_clientes_cad.Value.ToString("dd/MM/yyyy", CultureInfo.InvariantCulture)
                 Dim dataFormatada As DateTime
 
-                ' CStr gives the date in the current culture's short format, so this parse only
-                ' succeeds where that format is day/month/year. For example, 05/03/1990 becomes
-                ' "1990-03-05" for the insert.
+                ' The date is written and parsed as day/month/year in every culture. For example,
+                ' 05/03/1990 becomes "1990-03-05" for the insert.
                 dataFormatada = DateTime.ParseExact(stringdata, "dd/MM/yyyy", CultureInfo.InvariantCulture)
 
                 Dim dataFormatada2 = dataFormatada.ToString("yyyy-MM-dd")
@@ -307,17 +306,15 @@ Partial Public Class Gerencia
         dgv_produtos_vendidos_relatorios.DefaultCellStyle.Font = New Font("Xolonium", 9)
 
         'CONVERTER DATA PARA ANO-MES-DIA
-        Dim data_inicio = CStr(data_inicio_relatorios.Value.Date)
+        Dim data_inicio = data_inicio_relatorios.Value.ToString("dd/MM/yyyy", CultureInfo.InvariantCulture)
         Dim data_inicio_formatada As DateTime
 
-        ' The current culture's short date must be day/month/year, or ParseExact throws before any
-        ' query runs.
         data_inicio_formatada = DateTime.ParseExact(data_inicio, "dd/MM/yyyy", CultureInfo.InvariantCulture)
 
         Dim data_inicio_formatacao = data_inicio_formatada.ToString("yyyy-MM-dd")
 
         'CONVERTER DATA PARA ANO-MES-DIA
-        Dim data_fim = CStr(data_fim_relatorios.Value.Date)
+        Dim data_fim = data_fim_relatorios.Value.ToString("dd/MM/yyyy", CultureInfo.InvariantCulture)
         Dim data_fim_formatada As DateTime
 
         data_fim_formatada = DateTime.ParseExact(data_fim, "dd/MM/yyyy", CultureInfo.InvariantCulture)

@@ -475,7 +475,7 @@ Public Class Vendedor
         rs = ExecutarComParametros(sql, txt_cpf_mask.Text)
 
         Dim data As Date = data_nasc.Value
-        data = DateTime.ParseExact(data.Date, "dd/MM/yyyy", System.Globalization.CultureInfo.InvariantCulture)
+        data = DateTime.ParseExact(data.ToString("dd/MM/yyyy", System.Globalization.CultureInfo.InvariantCulture), "dd/MM/yyyy", System.Globalization.CultureInfo.InvariantCulture)
         Dim dataFormatoMySql As String = data.ToString("yyyy-MM-dd")
 
         If rs.EOF Then
@@ -484,7 +484,7 @@ Public Class Vendedor
         End If
 
         Dim hoje As Date = Date.Today
-        data = DateTime.ParseExact(hoje.Date, "dd/MM/yyyy", System.Globalization.CultureInfo.InvariantCulture)
+        data = DateTime.ParseExact(hoje.ToString("dd/MM/yyyy", System.Globalization.CultureInfo.InvariantCulture), "dd/MM/yyyy", System.Globalization.CultureInfo.InvariantCulture)
         dataFormatoMySql = data.ToString("yyyy-MM-dd")
 
         sql = "insert into tb_vendas (valor, data_venda) values(" & FormatNumber(lbl_valor_total.Text, 2, , , TriState.False).Replace(",", ".") & ",'" & dataFormatoMySql & "')"
