@@ -13,6 +13,14 @@ Public Class ConsultaTestes
         Dialogos(Sub() Abrir().SairToolStripMenuItem.PerformClick(), "senha-g2")
     End Sub
 
+    ' Com o gerente da instalação de senha trocada, "admin" não fecha o totem: sai com 7.
+    Public Shared Sub Sair_com_admin_de_senha_trocada()
+        Consultar("update tb_usuarios set senha = 'chefe' where id_usuario = 1")
+        Dialogos(Sub() Abrir().SairToolStripMenuItem.PerformClick(), "admin")
+        Environment.ExitCode = 7
+        Application.Exit()
+    End Sub
+
     <Fact>
     Public Sub J6_pesquisa_por_parte_do_nome()
         Dim halo = NovoProduto("Halo Infinite", "Jogo", "Microsoft", "Tiro", 199.9D)
@@ -43,6 +51,7 @@ Public Class ConsultaTestes
     <Fact>
     Public Sub J7_Sair_e_Fechar_com_senha_de_gerente_termina_o_programa()
         Assert.Equal(0, Rodar(GetType(ConsultaTestes), NameOf(Sair_com_senha_de_gerente)))
+        Assert.Equal(7, Rodar(GetType(ConsultaTestes), NameOf(Sair_com_admin_de_senha_trocada)))
     End Sub
 
 End Class
