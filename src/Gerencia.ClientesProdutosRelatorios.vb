@@ -25,7 +25,7 @@ Partial Public Class Gerencia
             rs = db.Execute(sql)
 
             If rs.EOF <> True Then
-                MsgBox("Cliente já cadastrado.", 64, "ATENÇÃO")
+                MsgBox("Cliente já cadastrado.", MsgBoxStyle.Information, "ATENÇÃO")
                 txt_cpf_clientes_cad.Text = ""
                 txt_cpf_clientes_cad.Focus()
             End If
@@ -39,7 +39,7 @@ Partial Public Class Gerencia
 
     Private Sub btn_confirmar_clientes_cad_Click(sender As Object, e As EventArgs) Handles btn_confirmar_clientes_cad.Click
         If txt_cpf_clientes_cad.Text = "   .   .   -" Or txt_nome_clientes_cad.Text = "" Then
-            MsgBox("Preencha todos os campos", 64, "ATENÇÃO")
+            MsgBox("Preencha todos os campos", MsgBoxStyle.Information, "ATENÇÃO")
 
             If txt_cpf_clientes_cad.Text = "   .   .   -" Then
                 txt_cpf_clientes_cad.Focus()
@@ -54,7 +54,7 @@ Partial Public Class Gerencia
             rs = db.Execute(sql)
 
             If rs.EOF <> True Then
-                MsgBox("Cliente já cadastrado.", 64, "ATENÇÃO")
+                MsgBox("Cliente já cadastrado.", MsgBoxStyle.Information, "ATENÇÃO")
                 limpar_campos_clientes_cad()
                 txt_cpf_clientes_cad.Focus()
             Else
@@ -70,7 +70,7 @@ Partial Public Class Gerencia
                 ' matching the form used by both lookups.
                 sql = "insert into tb_clientes (cpf, nome, data_nasc) values('" & txt_cpf_clientes_cad.Text & "', '" & texto_sql(txt_nome_clientes_cad.Text) & "', '" & dataFormatada2 & "')"
                 rs = db.Execute(sql)
-                MsgBox("Cliente cadastrado.", 64, "INFORMAÇÃO")
+                MsgBox("Cliente cadastrado.", MsgBoxStyle.Information, "INFORMAÇÃO")
                 limpar_campos_clientes_cad()
                 txt_cpf_clientes_cad.Focus()
             End If
@@ -192,7 +192,7 @@ Partial Public Class Gerencia
 
     Private Sub btn_registrar_produtos_cad_Click(sender As Object, e As EventArgs) Handles btn_registrar_produtos_cad.Click
         If txt_nomeproduto_produtos_cad.Text = "" Or txt_tipo_produtos_cad.Text = "" Or txt_marca_produtos_cad.Text = "" Or txt_categoria_produtos_cad.Text = "" Or txt_unidades_produtos_cad.Text = "" Or txt_preco_produtos_cad.Text = "" Then
-            MsgBox("Preencha todos os campos.", 64, "ATENÇÃO")
+            MsgBox("Preencha todos os campos.", MsgBoxStyle.Information, "ATENÇÃO")
 
             If txt_nomeproduto_produtos_cad.Text = "" Then
                 txt_nomeproduto_produtos_cad.Focus()
@@ -213,14 +213,14 @@ Partial Public Class Gerencia
                 ' reported before anything is written.
                 Int(txt_unidades_produtos_cad.Text)
             Catch ex As Exception
-                MsgBox("Unidades precisa ser um valor númerico.", 64, "ATENÇÃO")
+                MsgBox("Unidades precisa ser um valor númerico.", MsgBoxStyle.Information, "ATENÇÃO")
                 txt_unidades_produtos_cad.Focus()
                 Exit Sub
             End Try
             Try
                 Int(txt_preco_produtos_cad.Text)
             Catch ex As Exception
-                MsgBox("Preço precisa ser um valor númerico.", 64, "ATENÇÃO")
+                MsgBox("Preço precisa ser um valor númerico.", MsgBoxStyle.Information, "ATENÇÃO")
                 txt_preco_produtos_cad.Focus()
                 Exit Sub
             End Try
@@ -238,7 +238,7 @@ Partial Public Class Gerencia
             sql = "insert into tb_estoque (produto, quantidade) values(" & rs.Fields(0).Value & "," & Int(txt_unidades_produtos_cad.Text) & ")"
             rs = db.Execute(sql)
 
-            MsgBox("Produto Registrado com Sucesso.", 64, "INFORMAÇÃO")
+            MsgBox("Produto Registrado com Sucesso.", MsgBoxStyle.Information, "INFORMAÇÃO")
             limpar_campos_cad_produto()
             txt_nomeproduto_produtos_cad.Focus()
         End If
