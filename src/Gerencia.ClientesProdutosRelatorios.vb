@@ -1,4 +1,3 @@
-Imports System.Globalization
 Partial Public Class Gerencia
     Inherits System.Windows.Forms.Form
 
@@ -58,17 +57,11 @@ Partial Public Class Gerencia
                 limpar_campos_clientes_cad()
                 txt_cpf_clientes_cad.Focus()
             Else
-                Dim stringdata = datanasc_clientes_cad.Value.ToString("dd/MM/yyyy", CultureInfo.InvariantCulture)
-                Dim dataFormatada As DateTime
-
-                ' The date is written and parsed as day/month/year in every culture. For example,
-                ' 05/03/1990 becomes "1990-03-05" for the insert.
-                dataFormatada = DateTime.ParseExact(stringdata, "dd/MM/yyyy", CultureInfo.InvariantCulture)
-
-                Dim dataFormatada2 = dataFormatada.ToString("yyyy-MM-dd")
+                ' For example, 05/03/1990 becomes "1990-03-05" for the insert.
+                Dim dataFormatada = datanasc_clientes_cad.Value.ToString("yyyy-MM-dd")
                 ' The tax number is stored exactly as the masked text, punctuation included,
                 ' matching the form used by both lookups.
-                sql = "insert into tb_clientes (cpf, nome, data_nasc) values('" & txt_cpf_clientes_cad.Text & "', '" & texto_sql(txt_nome_clientes_cad.Text) & "', '" & dataFormatada2 & "')"
+                sql = "insert into tb_clientes (cpf, nome, data_nasc) values('" & txt_cpf_clientes_cad.Text & "', '" & texto_sql(txt_nome_clientes_cad.Text) & "', '" & dataFormatada & "')"
                 rs = db.Execute(sql)
                 MsgBox("Cliente cadastrado.", MsgBoxStyle.Information, "INFORMAÇÃO")
                 limpar_campos_clientes_cad()
@@ -306,20 +299,10 @@ Partial Public Class Gerencia
         dgv_produtos_vendidos_relatorios.DefaultCellStyle.Font = New Font("Xolonium", 9)
 
         'CONVERTER DATA PARA ANO-MES-DIA
-        Dim data_inicio = data_inicio_relatorios.Value.ToString("dd/MM/yyyy", CultureInfo.InvariantCulture)
-        Dim data_inicio_formatada As DateTime
-
-        data_inicio_formatada = DateTime.ParseExact(data_inicio, "dd/MM/yyyy", CultureInfo.InvariantCulture)
-
-        Dim data_inicio_formatacao = data_inicio_formatada.ToString("yyyy-MM-dd")
+        Dim data_inicio_formatacao = data_inicio_relatorios.Value.ToString("yyyy-MM-dd")
 
         'CONVERTER DATA PARA ANO-MES-DIA
-        Dim data_fim = data_fim_relatorios.Value.ToString("dd/MM/yyyy", CultureInfo.InvariantCulture)
-        Dim data_fim_formatada As DateTime
-
-        data_fim_formatada = DateTime.ParseExact(data_fim, "dd/MM/yyyy", CultureInfo.InvariantCulture)
-
-        Dim data_fim_formatacao = data_fim_formatada.ToString("yyyy-MM-dd")
+        Dim data_fim_formatacao = data_fim_relatorios.Value.ToString("yyyy-MM-dd")
 
         ' BETWEEN includes both ends. If the start date is after the end date, no rows come back
         ' and the subtotal shows zero.

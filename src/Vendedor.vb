@@ -414,9 +414,7 @@ Public Class Vendedor
             Dim valor_total As Double
 
             For Each linha As ListViewItem In lista_produtos.Items
-                Dim subtotal As Double
-                Double.TryParse(CDbl(linha.SubItems(2).Text) * CDbl(linha.SubItems(3).Text), subtotal)
-                valor_total += subtotal
+                valor_total += CDbl(linha.SubItems(2).Text) * CDbl(linha.SubItems(3).Text)
             Next
 
             lbl_valor_total.Text = FormatCurrency(valor_total)
@@ -474,18 +472,14 @@ Public Class Vendedor
         sql = "select * from tb_clientes where cpf= ?"
         rs = ExecutarComParametros(sql, txt_cpf_mask.Text)
 
-        Dim data As Date = data_nasc.Value
-        data = DateTime.ParseExact(data.ToString("dd/MM/yyyy", System.Globalization.CultureInfo.InvariantCulture), "dd/MM/yyyy", System.Globalization.CultureInfo.InvariantCulture)
-        Dim dataFormatoMySql As String = data.ToString("yyyy-MM-dd")
+        Dim dataFormatoMySql As String = data_nasc.Value.ToString("yyyy-MM-dd")
 
         If rs.EOF Then
             sql = "insert into tb_clientes (cpf, nome, data_nasc) values(?, ?, '" & dataFormatoMySql & "')"
             rs = ExecutarComParametros(sql, txt_cpf_mask.Text, txt_nome_cliente.Text)
         End If
 
-        Dim hoje As Date = Date.Today
-        data = DateTime.ParseExact(hoje.ToString("dd/MM/yyyy", System.Globalization.CultureInfo.InvariantCulture), "dd/MM/yyyy", System.Globalization.CultureInfo.InvariantCulture)
-        dataFormatoMySql = data.ToString("yyyy-MM-dd")
+        dataFormatoMySql = Date.Today.ToString("yyyy-MM-dd")
 
         sql = "insert into tb_vendas (valor, data_venda) values(" & FormatNumber(lbl_valor_total.Text, 2, , , TriState.False).Replace(",", ".") & ",'" & dataFormatoMySql & "')"
         rs = db.Execute(sql)
