@@ -3,7 +3,7 @@ Public Class ConsultaC
     Private Sub SairToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SairToolStripMenuItem.Click
         Dim pwd As String = InputBox("Execução Interrompida." & vbNewLine & "Por favor digite a senha para retornar.",
                    "Restrição de Acesso")
-        sql = "select * from tb_usuarios where senha=? and cargo = " & "1" & ""
+        sql = "select * from tb_usuarios where senha=? and cargo = 1"
         rs = ConsultaParametrizada(sql, pwd)
         If rs.EOF = False Then
             Me.Close()
@@ -18,7 +18,7 @@ Public Class ConsultaC
     Private Sub RetornarAoLoginToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RetornarAoLoginToolStripMenuItem.Click
         Dim pwd As String = InputBox("Execução Interrompida." & vbNewLine & "Por favor digite a senha para retornar.",
                    "Restrição de Acesso")
-        sql = "select * from tb_usuarios where senha=? and cargo = " & "1" & ""
+        sql = "select * from tb_usuarios where senha=? and cargo = 1"
         rs = ConsultaParametrizada(sql, pwd)
         If rs.EOF = False Then
             Login.Show()
