@@ -128,7 +128,7 @@ Partial Public Class Gerencia
                     dgv_infos_clientes_det.DefaultCellStyle.Font = New Font("Xolonium", 9)
 
                     ' Field 0 is read as the sale id for both the label and the item query, and
-                    ' must be read before rs is replaced at 156.
+                    ' must be read before rs is replaced below.
                     lbl_id_compra_clientes_det.Text = "ID " & rs.Fields(0).Value.ToString
 
                     sql = "SELECT tb_produtos.nome, tb_descricao_venda.quantidade FROM tb_descricao_venda INNER JOIN tb_produtos ON tb_descricao_venda.produto = tb_produtos.id_produto  WHERE venda =" & rs.Fields(0).Value & ""
